@@ -89,6 +89,52 @@ Partial Public Class Autoclicker
     Friend WithEvents TextBox36 As System.Windows.Forms.TextBox
     Friend WithEvents TextBox37 As System.Windows.Forms.TextBox
     Friend WithEvents TextBox38 As System.Windows.Forms.TextBox
+
+    'Requerido por el Diseñador de Windows Forms
+    'Los nueve paneles repiten los mismos controles, así que se crean en un bucle.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container
+        Me.SuspendLayout()
+        Dim browsers() As System.Windows.Forms.WebBrowser = {Me.NuevoWebBrowser1, Me.NuevoWebBrowser2, Me.NuevoWebBrowser3, _
+            Me.NuevoWebBrowser4, Me.NuevoWebBrowser5, Me.NuevoWebBrowser6, Me.NuevoWebBrowser7, Me.NuevoWebBrowser8, Me.NuevoWebBrowser9}
+        For n As Integer = 1 To 9
+            Dim x As Integer = ((n - 1) Mod 3) * 420
+            Dim y As Integer = ((n - 1) \ 3) * 310
+            '
+            'WebBrowser n, ListBox n, Button 2n y 2n+1, TextBox 5n-4 a 5n, Label 8n-2 a 8n+5
+            '
+            Me.AddControl(browsers(n - 1), "WebBrowser" & n, x + 5, y + 5, 200, 200)
+            Me.AddControl(New System.Windows.Forms.ListBox, "ListBox" & n, x + 5, y + 210, 200, 95)
+            For i As Integer = 0 To 7
+                If i < 2 Then Me.AddControl(New System.Windows.Forms.Button, "Button" & 2 * n + i, x + 210 + 100 * i, y + 275, 95, 25)
+                If i < 5 Then Me.AddControl(New System.Windows.Forms.TextBox, "TextBox" & 5 * n - 4 + i, x + 310, y + 5 + 33 * i, 100, 20)
+                Me.AddControl(New System.Windows.Forms.Label, "Label" & 8 * n - 2 + i, x + 210, y + 5 + 33 * i, 95, 23)
+            Next
+        Next
+        '
+        'Autoclicker
+        '
+        Me.ClientSize = New System.Drawing.Size(1260, 930)
+        Me.Name = "Autoclicker"
+        Me.Text = "Autoclicker"
+        Me.ResumeLayout(False)
+    End Sub
+
+    ''' <summary>
+    ''' Names, places and adds one control of a panel, captions labels and buttons with their names,
+    ''' and hands the control to the declared field of that name, if any, through its WithEvents setter.
+    ''' </summary>
+    Private Sub AddControl(ByVal control As System.Windows.Forms.Control, ByVal name As String, ByVal x As Integer, ByVal y As Integer, ByVal width As Integer, ByVal height As Integer)
+        control.Name = name
+        control.Location = New System.Drawing.Point(x, y)
+        control.Size = New System.Drawing.Size(width, height)
+        control.TabIndex = Me.Controls.Count
+        If TypeOf control Is System.Windows.Forms.Label OrElse TypeOf control Is System.Windows.Forms.Button Then control.Text = name
+        Me.Controls.Add(control)
+        Dim field As System.Reflection.PropertyInfo = GetType(Autoclicker).GetProperty(name, System.Reflection.BindingFlags.Instance Or System.Reflection.BindingFlags.Public Or System.Reflection.BindingFlags.NonPublic)
+        If field IsNot Nothing Then field.SetValue(Me, control, Nothing)
+    End Sub
 #End Region
 
 End Class
